@@ -7,6 +7,24 @@ Public Class GameScreen
     Dim CloseReason As String
 
     ''' <summary>
+    ''' True while a multiplayer turn is played: giving up then hands the correct count to
+    ''' MultiplayerGameOption instead of opening GameRegister.
+    ''' </summary>
+    Friend Multiplayer As Boolean
+
+    ''' <summary>
+    ''' Starts a game that gives Seconds for each text, for GameType's levels and the multiplayer
+    ''' turns. The bar counts down from Seconds, so its Value must start there and not at 0.
+    ''' </summary>
+    Friend Sub StartGame(ByVal Seconds As Integer)
+        Label3.Text = Seconds
+        Label6.Text = Seconds
+        ProgressBar1.Maximum = Seconds
+        ProgressBar1.Value = Seconds
+        Me.Show()
+    End Sub
+
+    ''' <summary>
     ''' A close goes through only when CloseReason is "End". In VB, "= Nothing" is also true for an
     ''' empty string, so both count as unset. An unset value cancels the close and asks the give-up
     ''' question instead.
@@ -44,6 +62,12 @@ Public Class GameScreen
         TimeTakenProgress.Enabled = False
 
         If MessageBox.Show("Are you sure you want to giveup?", "Giveup..(Game paused)", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+            If Multiplayer Then
+                CloseReason = "End"
+                Me.Close()
+                MultiplayerGameOption.TurnEnded(Label8.Text)
+                Exit Sub
+            End If
             GameRegister.Show()
             GameRegister.BringToFront()
 

@@ -132,6 +132,7 @@ Partial Class MultiplayerGameResult
         Me.ForeColor = System.Drawing.Color.White
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Fixed3D
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.KeyPreview = True
         Me.Margin = New System.Windows.Forms.Padding(5, 6, 5, 6)
         Me.Name = "MultiplayerGameResult"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
