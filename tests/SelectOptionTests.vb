@@ -12,6 +12,17 @@ Public Class SelectOptionTests
     End Sub
 
     <Fact>
+    Public Sub EscOnGameTypeOrTheMultiplayerSetupReturnsToSelectOption()
+        For Each Screen As Form In {Forms.GameType, Forms.MultiplayerGameOption}
+            Screen.Show()
+            Press(Screen, Keys.Escape)
+            Assert.True(Screen.IsDisposed)
+            Assert.True(Forms.SelectOption.Visible)
+            Forms.SelectOption = Nothing
+        Next
+    End Sub
+
+    <Fact>
     Public Sub HoverSwapsEachPictureAndItsBorder()
         Forms.SelectOption.Show()
         For Each Box In {Forms.SelectOption.PictureBox2, Forms.SelectOption.PictureBox3}
