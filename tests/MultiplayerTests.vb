@@ -35,6 +35,7 @@ Public Class MultiplayerTests
         Assert.Equal(Winner, Result.Label3.Text)
         Assert.Equal("Ann : " & Ann, Result.Label4.Text)
         Assert.Equal("Bob : " & Bob, Result.Label5.Text)
+        Assert.True(Result.Label5.Bottom <= Result.ClientSize.Height)
     End Sub
 
     <Fact>
