@@ -35,7 +35,9 @@ Public Class SelectOption
     End Sub
 
     ''' <summary>
-    ''' Hover swaps in the highlight image and drops the 3D border. MouseLeave must restore both.
+    ''' Hover swaps in the highlight image and drops the 3D border. MouseLeave must restore both,
+    ''' but only once the pointer is outside: Mono raises MouseLeave when the border change
+    ''' recreates the box's window, with the pointer still inside.
     ''' </summary>
     Private Sub PictureBox2_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox2.MouseHover
         PictureBox2.BorderStyle = BorderStyle.None
@@ -43,6 +45,7 @@ Public Class SelectOption
     End Sub
 
     Private Sub PictureBox2_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox2.MouseLeave
+        If PictureBox2.ClientRectangle.Contains(PictureBox2.PointToClient(MousePosition)) Then Exit Sub
         PictureBox2.BorderStyle = BorderStyle.Fixed3D
         PictureBox2.Image = My.Resources.Single_Player
     End Sub
@@ -53,6 +56,7 @@ Public Class SelectOption
     End Sub
 
     Private Sub PictureBox3_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox3.MouseLeave
+        If PictureBox3.ClientRectangle.Contains(PictureBox3.PointToClient(MousePosition)) Then Exit Sub
         PictureBox3.BorderStyle = BorderStyle.Fixed3D
         PictureBox3.Image = My.Resources.Multiplayer
     End Sub

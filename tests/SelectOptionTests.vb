@@ -31,6 +31,11 @@ Public Class SelectOptionTests
             Assert.Equal(BorderStyle.None, Box.BorderStyle)
             Assert.NotSame(Picture, Box.Image)
             Picture = Box.Image
+            Cursor.Position = Box.PointToScreen(New Point(Box.Width \ 2, Box.Height \ 2))
+            Raise(Box, "MouseLeave")
+            Assert.Equal(BorderStyle.None, Box.BorderStyle)
+            Assert.Same(Picture, Box.Image)
+            Cursor.Position = Box.PointToScreen(New Point(Box.Width + 5, Box.Height + 5))
             Raise(Box, "MouseLeave")
             Assert.Equal(BorderStyle.Fixed3D, Box.BorderStyle)
             Assert.NotSame(Picture, Box.Image)
