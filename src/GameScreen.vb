@@ -285,8 +285,8 @@ Public Class GameScreen
                     ' Appends a new line, a dashed separator, the achievement name in quotes
                     ' followed by "achieved", and a "Time : " line with the local clock. The full
                     ' history lives in this one Records string.
-                    My.Settings.Records = My.Settings.Records + CType((((ControlChars.NewLine + "----------------------------------------------------------------") _
-                    + (ControlChars.NewLine + "'" + Label12.Text + "' achieved") + ControlChars.NewLine + "Time : ") & My.Computer.Clock.LocalTime), String)
+                    My.Settings.Records = My.Settings.Records + ControlChars.NewLine + "----------------------------------------------------------------" _
+                    + ControlChars.NewLine + "'" + Label12.Text + "' achieved" + ControlChars.NewLine + "Time : " & My.Computer.Clock.LocalTime
                     My.Settings.Save()
                 End If
             End If
@@ -301,8 +301,8 @@ Public Class GameScreen
                     PanelHider.Enabled = True
                     Label12.Text = "Learning to be like a normal"
 
-                    My.Settings.Records = My.Settings.Records + CType((((ControlChars.NewLine + "----------------------------------------------------------------") _
-                    + (ControlChars.NewLine + "'" + Label12.Text + "' achieved") + ControlChars.NewLine + "Time : ") & My.Computer.Clock.LocalTime), String)
+                    My.Settings.Records = My.Settings.Records + ControlChars.NewLine + "----------------------------------------------------------------" _
+                    + ControlChars.NewLine + "'" + Label12.Text + "' achieved" + ControlChars.NewLine + "Time : " & My.Computer.Clock.LocalTime
                     My.Settings.Save()
                 End If
             End If
@@ -317,8 +317,8 @@ Public Class GameScreen
                     PanelHider.Enabled = True
                     Label12.Text = "I am Normal!"
 
-                    My.Settings.Records = My.Settings.Records + CType((((ControlChars.NewLine + "----------------------------------------------------------------") _
-                    + (ControlChars.NewLine + "'" + Label12.Text + "' achieved") + ControlChars.NewLine + "Time : ") & My.Computer.Clock.LocalTime), String)
+                    My.Settings.Records = My.Settings.Records + ControlChars.NewLine + "----------------------------------------------------------------" _
+                    + ControlChars.NewLine + "'" + Label12.Text + "' achieved" + ControlChars.NewLine + "Time : " & My.Computer.Clock.LocalTime
                     My.Settings.Save()
                 End If
             End If
@@ -333,8 +333,8 @@ Public Class GameScreen
                     PanelHider.Enabled = True
                     Label12.Text = "Just ask me right away,I will type it"
 
-                    My.Settings.Records = My.Settings.Records + CType((((ControlChars.NewLine + "----------------------------------------------------------------") _
-                    + (ControlChars.NewLine + "'" + Label12.Text + "' achieved") + ControlChars.NewLine + "Time : ") & My.Computer.Clock.LocalTime), String)
+                    My.Settings.Records = My.Settings.Records + ControlChars.NewLine + "----------------------------------------------------------------" _
+                    + ControlChars.NewLine + "'" + Label12.Text + "' achieved" + ControlChars.NewLine + "Time : " & My.Computer.Clock.LocalTime
                     My.Settings.Save()
                 End If
             End If
@@ -349,8 +349,8 @@ Public Class GameScreen
                     PanelHider.Enabled = True
                     Label12.Text = "Ready to become FasterTyper"
 
-                    My.Settings.Records = My.Settings.Records + CType((((ControlChars.NewLine + "----------------------------------------------------------------") _
-                    + (ControlChars.NewLine + "'" + Label12.Text + "' achieved") + ControlChars.NewLine + "Time : ") & My.Computer.Clock.LocalTime), String)
+                    My.Settings.Records = My.Settings.Records + ControlChars.NewLine + "----------------------------------------------------------------" _
+                    + ControlChars.NewLine + "'" + Label12.Text + "' achieved" + ControlChars.NewLine + "Time : " & My.Computer.Clock.LocalTime
                     My.Settings.Save()
                 End If
             End If
@@ -365,8 +365,8 @@ Public Class GameScreen
                     PanelHider.Enabled = True
                     Label12.Text = "I am the FasterTyper"
 
-                    My.Settings.Records = My.Settings.Records + CType((((ControlChars.NewLine + "----------------------------------------------------------------") _
-                    + (ControlChars.NewLine + "'" + Label12.Text + "' achieved") + ControlChars.NewLine + "Time : ") & My.Computer.Clock.LocalTime), String)
+                    My.Settings.Records = My.Settings.Records + ControlChars.NewLine + "----------------------------------------------------------------" _
+                    + ControlChars.NewLine + "'" + Label12.Text + "' achieved" + ControlChars.NewLine + "Time : " & My.Computer.Clock.LocalTime
                     My.Settings.Save()
                 End If
             End If
