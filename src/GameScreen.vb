@@ -135,8 +135,6 @@ Public Class GameScreen
     ''' Disabling it at the end makes it fire only once per unlock.
     ''' </summary>
     Private Sub PanelHider_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PanelHider.Tick
-        PanelHider.Start()
-        PanelHider.Stop()
         Panel3.Hide()
         PanelHider.Enabled = False
     End Sub
@@ -170,7 +168,7 @@ Public Class GameScreen
             ProgressBar1.Value = ProgressBar1.Maximum
             ' Val returns Double, so the sum is written back as text. For example, "7" becomes
             ' "8".
-            Label8.Text = Val(Label8.Text) + Val(1)
+            Label8.Text = Val(Label8.Text) + 1
             Label6.Text = Label3.Text
             MsgBox("Correct! Moving to next text", MsgBoxStyle.Information)
             RichTextBox2.Clear()
